@@ -1,0 +1,63 @@
+Imports System.ComponentModel
+Imports System.Data.SQLite
+Imports Tipovi
+
+Partial Public Class TrenutniJezik
+    Implements INotifyPropertyChanged, IDisposable
+
+#Region "Baze"
+
+    ''' <summary>
+    ''' funkcija za backup lokalne baze u cache 
+    ''' </summary>
+    Public Function BackupDatabase() As String
+        ' Stays empty unless the source database opens, so callers get an empty string on failure.
+        Dim sPath As String = String.Empty
+        Dim sCache As String = Environment.GetFolderPath(Environment.SpecialFolder.InternetCache)
+        If System.IO.Directory.Exists(sCache & "\INFARKTURIRANJE") = False Then
+            System.IO.Directory.CreateDirectory(sCache & "\INFARKTURIRANJE")
+        Else
+            ' An earlier copy can only exist when the folder was already there.
+            If System.IO.File.Exists(sCache & "\INFARKTURIRANJE\Jezici.sqlite") = True Then
+                System.IO.File.Delete(sCache & "\INFARKTURIRANJE\Jezici.sqlite")
+            End If
+        End If
+
+        Dim osPath2 = sCache & "\INFARKTURIRANJE\Jezici.sqlite"
+
+        Using sviQ As New SQLiteConnection(bOpcijeLokalno.ConnectionStringJezici)
+            Try
+                sviQ.Open()
+
+                ' FailIfMissing=False lets SQLite create the target file.
+                Using resQ As New SQLiteConnection(("Data Source=" & osPath2 & ";Version=3;New=False;Compress=True;FailIfMissing=False;").Replace("\", "/"))
+                    Try
+                        resQ.Open()
+                        ' A page count of -1 copies every page in one step, from the source main
+                        ' database into the target main database.
+                        sviQ.BackupDatabase(resQ, "main", "main", -1, Nothing, 0)
+                        resQ.Close()
+
+                        resQ.Open()
+                        resQ.Close()
+                    Catch ex As Exception
+                    Finally
+                        resQ.Dispose()
+                    End Try
+                End Using
+
+                sviQ.Close()
+                sPath = osPath2
+            Catch ex As Exception
+            Finally
+                sviQ.Dispose()
+            End Try
+        End Using
+        Return sPath
+    End Function
+
+
+#End Region
+
+
+End Class
