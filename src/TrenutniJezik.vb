@@ -22,35 +22,6 @@ Partial Public Class TrenutniJezik
    ''' </summary>
    Dim dbBrojevi As SQLite.SQLiteConnection
    'ovdje definiramo sve parametre koji se koriste u ovoj klasi
-   ''' <summary>
-   ''' This statement continues onto the next line because it breaks after a comma, which needs
-   ''' no underscore. Every name in both lines takes the single As String at the end. Removing or
-   ''' moving that clause changes the type of all of them.
-   ''' </summary>
-   Dim _VALUTA_TEXT, _TECAJ_TEXT, _IBAN_TEXT, _SWIFT_TEXT, _OIB_TEXT, _PDV_ID, _BrojRacuna, _BrojPonude, _DevizniRacun, _ZiroRacun, _RobuPredao, _RobuPreuzeo, _DokumentUkupno,
-         _RabatUkupno, _PopustUkupno, _PorezUkupno, _IznosUkupno, _PrenosNaSljedecuStranu, _DonosSaPrethodneStrane, _Stranica, _NacinPlacanja, _Storno As String
-   ''' <summary>
-   ''' This statement follows the same rule. The names on both lines get their type from the
-   ''' final As String.
-   ''' </summary>
-   Dim _PorezKolona, _PorezIznosKolona, _PorezPlusIznosKolona, _Iznos, _IznosIznos, _NabavnaCijena, _CijenaMinusRabat, _RabatIznos, _RabatPosto, _PopustIznos, _PopustPosto, _Cijena,
-         _Kolicina, _MjernaJedinica, _KataloskiBroj, _NazivArtikla, _Sifra, _Rbr As String
-   'definiramo sve parametre i prevode zajedničkog teksta koji se koristi na obrascima unutar programa, a ne odnosi se na ispis
-   ''' <summary>
-   ''' An attribute placed before a Dim applies to every variable declared in that statement.
-   ''' Here Category covers _Global_Artikli, _Global_Cijena and _KolicinaPoruka alike. Splitting
-   ''' the next line into separate statements would leave the later names without it.
-   ''' </summary>
-   <Category("Sucelje")>
-   Dim _Global_Artikli As String, _Global_Cijena As String, _KolicinaPoruka As String
-   ''' <summary>
-   ''' This attribute applies to both _Global_CistiSve and _Global_Banka, because they share one
-   ''' statement.
-   ''' </summary>
-   <Category("Sucelje")>
-   Dim _Global_CistiSve As String, _Global_Banka As String
-   'definiramo sve parametre i ispisane tekstove koji se odnose na Ispis
-   Dim _GlobalIspis_DodatniTekstIspisDodatnogPodatkaIspodArtikla As String
    'definiramo sve parametre i prevode koda koji se odnosi na obradu podataka u programu, a ne odnosi se na ispis
    'definiramo parametre i prevode koda koji se odnosi na obrasce
    Dim _frmTraziDetaljnoPartneri_Text As String
