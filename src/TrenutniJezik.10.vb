@@ -345,6 +345,10 @@ Partial Public Class TrenutniJezik
                             .Item("@Vrsta").value = 0
                         End With
                         sqlComm_.ExecuteNonQuery()
+                        ' The new language is held as if it had been found above.
+                        _TablicaJezici.Rows.Add(CInt(id_), "Hrvatski", 1, 17, "i")
+                        _IDJezik = CInt(id_)
+                        bInserted = True
                     Else
                         ' Thrown when the new ID could not be read. It lands in the Catch below,
                         ' which tries the reduced insert.
@@ -619,6 +623,9 @@ Partial Public Class TrenutniJezik
                             .Item("@Vrsta").value = 0
                         End With
                         sqlComm_.ExecuteNonQuery()
+                        _TablicaJezici.Rows.Add(CInt(bId), "Hrvatski", 1)
+                        _IDJezik = CInt(bId)
+                        bInserted = True
                     Else
                         ' Lands in the inner Catch, which shows the message and leaves bInserted
                         ' False.
@@ -644,8 +651,8 @@ Partial Public Class TrenutniJezik
 
         End Using
 
-        ' bInserted is True only when the MAX(ID) query found a default language. The load runs
-        ' after the Using, once the connection is closed and _popunjavam is False.
+        ' bInserted is True when the MAX(ID) query found a default language or one was created. The
+        ' load runs after the Using, once the connection is closed and _popunjavam is False.
         If bInserted Then
             UcitajJezik(_IDJezik)
         End If

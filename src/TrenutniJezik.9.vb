@@ -878,6 +878,7 @@ Partial Public Class TrenutniJezik
     End Function
 
     Public Function GetProperty(info As String) As Object
+        Return Me.GetType().GetProperty(info).GetValue(Me, Nothing)
     End Function
 
 
@@ -965,7 +966,7 @@ Partial Public Class TrenutniJezik
                     _StoM = "stotine"
                     _Tisuca = "tisuća"
                     _TisucaM = "tisuće"
-                    _Milion = "Milion"
+                    _Milion = "milijun"
                     _Milijarda = "milijarda"
                     _MilijardaM = "milijarda"
                     _MilionM = "milijuna"

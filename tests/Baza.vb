@@ -17,13 +17,25 @@ Public Class Baza
     End Sub
 
     ''' <summary>
-    ''' Runs SQL on the database and returns the first column of the first row.
+    ''' Runs SQL on the database, with the values as @p0, @p1, ..., and returns the first column of
+    ''' the first row.
     ''' </summary>
-    Public Function Izvrsi(sql As String) As Object
+    Public Function Izvrsi(sql As String, ParamArray vrijednosti As Object()) As Object
         Using veza As New SQLiteConnection(Opcije.ConnectionStringJezici)
             veza.Open()
-            Return New SQLiteCommand(sql, veza).ExecuteScalar()
+            Dim naredba As New SQLiteCommand(sql, veza)
+            For i As Integer = 0 To vrijednosti.Length - 1
+                naredba.Parameters.AddWithValue("@p" & i, If(vrijednosti(i), DBNull.Value))
+            Next
+            Return naredba.ExecuteScalar()
         End Using
+    End Function
+
+    ''' <summary>
+    ''' Adds a language row that is not the default and returns its ID.
+    ''' </summary>
+    Public Function DodajJezik(naziv As String, Optional gid As Object = Nothing, Optional veznik As String = "i") As Integer
+        Return CInt(Izvrsi("INSERT INTO Jezici (Naziv, GID, Veznik) VALUES (@p0, @p1, @p2); SELECT last_insert_rowid()", naziv, gid, veznik))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
