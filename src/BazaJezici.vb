@@ -32,7 +32,8 @@ Public Class BazaJezici
         End Get
         Set(value As Boolean)
             _JeDefault = value
-            ' Assigning True makes this language the only default in the database.
+            ' Assigning True makes this language the only default in the database and in
+            ' TablicaJezici.
             OdigrajDefault()
             NotifyPropertyChanged("JeDefault")
         End Set
@@ -109,7 +110,7 @@ Public Class BazaJezici
         End Try
         If IntRez = -1 Then
             Try
-                IntRez = _TablicaJezici.Select(String.Empty, "GID IS NOT NULL")(0).Item("GID")
+                IntRez = _TablicaJezici.Select("GID IS NOT NULL")(0).Item("GID")
             Catch ex As Exception
                 IntRez = -1
             End Try
@@ -222,6 +223,7 @@ Public Class BazaJezici
             Finally
                 Konekcija.Close()
                 Konekcija.Dispose()
+                _Popunjavam = False
             End Try
         End Using
     End Function
@@ -230,7 +232,6 @@ Public Class BazaJezici
         _Popunjavam = True
         Using Konekcija As New SQLiteConnection(bOpcijeLokalno.ConnectionStringJezici)
             Try
-                _TablicaPostavke.Rows.Clear()
                 Konekcija.Open()
                 Dim Cmd As New SQLiteCommand(String.Empty, Konekcija)
                 If _JeDefault Then
@@ -240,12 +241,17 @@ Public Class BazaJezici
                     Cmd.ExecuteNonQuery()
                     Cmd.CommandText = "UPDATE Jezici SET Osnovni = 1 WHERE ID = " & _IDJezik.ToString
                     Cmd.ExecuteNonQuery()
+                    ' The local rows follow, so DajIDOsnovni and JeDefault answer the new default.
+                    For Each Red As DataRow In _TablicaJezici.Rows
+                        Red.Item("Osnovni") = If(CInt(Red.Item("ID")) = _IDJezik, 1, 0)
+                    Next
                 End If
             Catch ex As Exception
                 MsgBox("Greška kod označavanja jezika !!!" & vbCrLf & "Opis greške : " & ex.Message, MsgBoxStyle.Critical, "Greška")
             Finally
                 Konekcija.Close()
                 Konekcija.Dispose()
+                _Popunjavam = False
             End Try
         End Using
     End Function
@@ -412,24 +418,23 @@ Public Class BazaJezici
                         ' The local row is added with Osnovni 0, so a new language is never the
                         ' default until JeDefault is set.
                         _TablicaJezici.Rows.Add(CInt(rowid), NazivJezika, 0, _GoogleID, _Veznik)
-                        _IDJezik = CInt(rowid)
 
                         ' Copies the number names of the row with Osnovni = 1. If no language is
                         ' default, the subquery yields NULL, nothing matches and no rows are
                         ' copied.
                         Cmd.CommandText = "INSERT INTO IznosiBroj(IDJezik, Broj, Jedinicno, Tisuca, Milion, Milijarda) " & _
-                            "SELECT " & _IDJezik.ToString & ",Broj, Jedinicno, Tisuca, Milion, Milijarda " & _
+                            "SELECT " & rowid.ToString & ",Broj, Jedinicno, Tisuca, Milion, Milijarda " & _
                             "FROM IznosiBroj WHERE IDJezik = (SELECT ID FROM Jezici WHERE Osnovni = 1)"
 
                         Cmd.ExecuteNonQuery()
                         Cmd.CommandText = "INSERT INTO IznosiGrupe(IDJezik, Sto, StoM, Tisuca, TisucaM, Milion, MilionM, Milijarda, MilijardaM) " & _
-                            "SELECT " & _IDJezik.ToString & ",Sto, StoM, Tisuca, TisucaM, Milion, MilionM, Milijarda, MilijardaM " & _
+                            "SELECT " & rowid.ToString & ",Sto, StoM, Tisuca, TisucaM, Milion, MilionM, Milijarda, MilijardaM " & _
                             "FROM IznosiGrupe WHERE IDJezik = (SELECT ID FROM Jezici WHERE Osnovni = 1)"
                         Cmd.ExecuteNonQuery()
 
                         ' The new ID is an integer and is concatenated into the text. The three
                         ' parameters are added once and given new values for each property.
-                        Cmd.CommandText = "INSERT INTO Rijeci (IDJezik, Sta, Vrijednost, Vrsta) VALUES (" & _IDJezik.ToString & ", @Sta, @Vrijednost, @Vrsta)"
+                        Cmd.CommandText = "INSERT INTO Rijeci (IDJezik, Sta, Vrijednost, Vrsta) VALUES (" & rowid.ToString & ", @Sta, @Vrijednost, @Vrsta)"
                         With Cmd.Parameters
                             .Add("@Sta", DbType.String)
                             .Add("@Vrijednost", DbType.String)
@@ -458,7 +463,8 @@ Public Class BazaJezici
                             End If
                         Next
                         Rez = True
-                        IDJezik = _IDJezik
+                        ' Selects the new language: its words, numbers and JeDefault are loaded.
+                        IDJezik = CInt(rowid)
                     Else
                         Throw New Exception("Unos jezika nije uspio !!!")
                     End If
