@@ -1,7 +1,7 @@
 Public Class BazaJeziciTest
 
     Private Const BrojSql As String = "INSERT INTO IznosiBroj VALUES (@p0, @p1, @p2, @p3, @p4, @p5)"
-    Private Const GrupaSql As String = "INSERT INTO IznosiGrupe VALUES (@p0, @p1, 'stotine', @p2, 'tisuće', 'milijun', 'milijuna', 'milijarda', 'milijarde')"
+    Private Const GrupaSql As String = "INSERT INTO IznosiGrupe VALUES (@p0, @p1, @p1, @p2, @p2, @p1, @p1, @p1, @p1)"
     Private Const RijecSql As String = "INSERT INTO Rijeci (IDJezik, Sta, Vrijednost, Vrsta) VALUES (@p0, @p1, @p2, 0)"
 
     ''' <summary>
@@ -69,7 +69,7 @@ Public Class BazaJeziciTest
                 Assert.False(jezici.ProvjeriNaziv("Deutsch"))
                 Assert.False(jezici.ProvjeriNaziv("Hrvatski"))
 
-                Dim njemacki As Integer = CInt(baza.Izvrsi("SELECT ID FROM Jezici WHERE Naziv = 'Deutsch'"))
+                Dim njemacki As Integer = CInt(baza.Izvrsi("SELECT ID FROM Jezici WHERE Naziv = @p0", "Deutsch"))
                 Assert.Equal(njemacki, jezici.IDJezik)
                 Assert.False(jezici.JeDefault)
                 Assert.Equal(46L, baza.Izvrsi("SELECT COUNT(*) FROM Rijeci WHERE IDJezik = @p0", njemacki))
@@ -162,7 +162,7 @@ Public Class BazaJeziciTest
                 Assert.Equal("", jezici.GetProperty("BrojPonude", 1))
                 Assert.Equal(2, jezici.TablicaPostavke.Rows.Count)
                 Assert.Equal(2L, baza.Izvrsi("SELECT COUNT(*) FROM Rijeci WHERE IDJezik = @p0", engleski))
-                Assert.Equal("BILL no. ", baza.Izvrsi("SELECT Vrijednost FROM Rijeci WHERE IDJezik = @p0 AND Sta = 'BrojRacuna'", engleski))
+                Assert.Equal("BILL no. ", baza.Izvrsi("SELECT Vrijednost FROM Rijeci WHERE IDJezik = @p0 AND Sta = @p1", engleski, "BrojRacuna"))
             End Using
         End Using
     End Sub

@@ -13,7 +13,7 @@ Public Class TrenutniJezikTest
                 Assert.Equal("Hrvatski", prvi.DajNazivJezikOsnovni())
                 Assert.Equal(1, prvi.TablaJezici.Rows.Count)
                 Assert.Equal("i", prvi.Veznik)
-                Assert.Equal("RAČUN br. ", baza.Izvrsi("SELECT Vrijednost FROM Rijeci WHERE IDJezik = @p0 AND Sta = 'BrojRacuna'", id))
+                Assert.Equal("RAČUN br. ", baza.Izvrsi("SELECT Vrijednost FROM Rijeci WHERE IDJezik = @p0 AND Sta = @p1", id, "BrojRacuna"))
 
                 Using drugi As New TrenutniJezik(baza.Opcije, baza.Tvrtka)
                     Assert.Equal(id, drugi.IDJezik)
@@ -32,7 +32,7 @@ Public Class TrenutniJezikTest
                 Dim osnovni As Integer = jezik.IDJezik
                 Dim engleski As Integer = baza.DodajJezik("English", 21, "and")
                 baza.Izvrsi(RijecSql, engleski, "BrojRacuna", "INVOICE no. ")
-                baza.Izvrsi("INSERT INTO IznosiGrupe VALUES (@p0, 'hundred', 'hundred', 'thousand', 'thousand', 'million', 'million', 'billion', 'billion')", engleski)
+                baza.Izvrsi("INSERT INTO IznosiGrupe VALUES (@p0, @p1, @p1, @p2, @p2, @p3, @p3, @p4, @p4)", engleski, "hundred", "thousand", "million", "billion")
                 Dim njemacki As Integer = baza.DodajJezik("Deutsch")
                 jezik.RefreshJezika()
 
@@ -77,7 +77,7 @@ Public Class TrenutniJezikTest
                 jezik.FaktureIzradioTekst = "Račun izradio : "
                 Assert.True(jezik.SetProperty("BrojRacuna", "R-1 ", 0))
                 Assert.True(jezik.SetProperty("frmZirac_Novi", "Novi račun", 0))
-                Assert.Equal(1L, baza.Izvrsi("SELECT COUNT(*) FROM Rijeci WHERE Sta = 'BrojRacuna'"))
+                Assert.Equal(1L, baza.Izvrsi("SELECT COUNT(*) FROM Rijeci WHERE Sta = @p0", "BrojRacuna"))
             End Using
             Using jezik As New TrenutniJezik(baza.Opcije, baza.Tvrtka)
                 Assert.Equal("Račun izradio : ", jezik.FaktureIzradioTekst)
@@ -144,7 +144,7 @@ Public Class TrenutniJezikTest
                 Assert.Equal("Izradio", jezik.PonudeIzradioTekst)
                 Assert.Equal("Izradio", jezik.PropertyDajDefaultValue("PonudeIzradioTekst"))
                 Assert.Equal("", jezik.PropertyDajDefaultValue("frmZirac_Vrsta"))
-                Assert.Equal(0L, baza.Izvrsi("SELECT COUNT(*) FROM Rijeci WHERE Sta = 'PonudeIzradioTekst'"))
+                Assert.Equal(0L, baza.Izvrsi("SELECT COUNT(*) FROM Rijeci WHERE Sta = @p0", "PonudeIzradioTekst"))
             End Using
         End Using
     End Sub
