@@ -180,7 +180,7 @@ Partial Public Class TrenutniJezik : Implements INotifyPropertyChanged, IDisposa
     End Property
     Public Property Global_Komentar_Dvotocka() As String
         Get
-            Return _Global_Komentar
+            Return _Global_Komentar + " :"
         End Get
         Set(value As String)
 
@@ -350,6 +350,7 @@ Partial Public Class TrenutniJezik : Implements INotifyPropertyChanged, IDisposa
         Set(value As String)
             _Global_lnkPeriodDo = value
             NotifyPropertyChanged("Global_lnkPeriodDo")
+            NotifyPropertyChanged("Global_lnkPeriodDo_Dvotocka")
         End Set
     End Property
 
@@ -371,6 +372,7 @@ Partial Public Class TrenutniJezik : Implements INotifyPropertyChanged, IDisposa
         Set(value As String)
             _Global_lnkPeriodOd = value
             NotifyPropertyChanged("Global_lnkPeriodOd")
+            NotifyPropertyChanged("Global_lnkPeriodOd_Dvotocka")
         End Set
     End Property
 
@@ -550,7 +552,7 @@ Partial Public Class TrenutniJezik : Implements INotifyPropertyChanged, IDisposa
 
     Public Property Global_NabavaIznos_Dvotocka() As String
         Get
-            Return _Global_NabavaIznos
+            Return _Global_NabavaIznos + " :"
         End Get
         Set(value As String)
 
@@ -1292,9 +1294,8 @@ Partial Public Class TrenutniJezik : Implements INotifyPropertyChanged, IDisposa
             Return _Global_ProdajnaVrijednostMalo.ToUpper + " :"
         End Get
         Set(value As String)
-            ' The value is discarded. This setter raises the notice under the name
-            ' Global_ProdajnaVrijednost, not under its own name.
-            NotifyPropertyChanged("Global_ProdajnaVrijednost")
+            ' The value is discarded. Assigning anything here only raises this label's own notice.
+            NotifyPropertyChanged("Global_ProdajnaVrijednost_Dvotocka")
         End Set
     End Property
     Public Property Global_ProdajniIznos() As String

@@ -312,6 +312,7 @@ Partial Public Class TrenutniJezik
         Set(value As String)
             _Global_ZiroRacun = value
             NotifyPropertyChanged("Global_ZiroRacun")
+            NotifyPropertyChanged("Global_ZiroRacun_Dvotocka")
         End Set
         Get
             Return _Global_ZiroRacun
@@ -320,11 +321,9 @@ Partial Public Class TrenutniJezik
 
     Public Property Global_ZiroRacun_Dvotocka As String
         Set(value As String)
-            _Global_ZiroRacun = value
-            NotifyPropertyChanged("Global_ZiroRacun")
         End Set
         Get
-            Return _Global_ZiroRacun
+            Return _Global_ZiroRacun & " :"
         End Get
     End Property
 
@@ -445,6 +444,7 @@ Partial Public Class TrenutniJezik
         Set(value As String)
             _GlobalIspis_DatumDokumenta = value
             NotifyPropertyChanged("GlobalIspis_DatumDokumenta")
+            NotifyPropertyChanged("GlobalIspis_DatumDokumenta_Dvotocka")
         End Set
         Get
             Return _GlobalIspis_DatumDokumenta
@@ -677,6 +677,9 @@ Partial Public Class TrenutniJezik
         Set(value As String)
             _GlobalIspis_KarticePartnera = value
             NotifyPropertyChanged("GlobalIspis_KarticePartnera")
+            NotifyPropertyChanged("GlobalIspis_KarticePartnera_PDF")
+            NotifyPropertyChanged("GlobalIspis_KarticePartnera_Word")
+            NotifyPropertyChanged("GlobalIspis_KarticePartnera_Excel")
         End Set
         Get
             Return _GlobalIspis_KarticePartnera

@@ -761,9 +761,13 @@ Partial Public Class TrenutniJezik
         End Get
         Set(ByVal value As String)
             ' The partner-list title is the source for the PDF, Excel and Word export captions,
-            ' which add fixed suffixes to this field when they are read.
+            ' which add fixed suffixes to this field when they are read, so their names are raised
+            ' too.
             _frmPartneri_PopisPartnera = value
             NotifyPropertyChanged("frmPartneri_PopisPartnera")
+            NotifyPropertyChanged("frmPartneri_PopisPartnera_PDF")
+            NotifyPropertyChanged("frmPartneri_PopisPartnera_Excel")
+            NotifyPropertyChanged("frmPartneri_PopisPartnera_Word")
         End Set
     End Property
 

@@ -60,10 +60,21 @@ Public Class TrenutniJezikTest
             Using jezik As New TrenutniJezik(baza.Opcije, baza.Tvrtka)
                 baza.Izvrsi(RijecSql, jezik.IDJezik, "frmZirac_Vrsta", "Tip")
                 baza.Izvrsi(RijecSql, jezik.IDJezik, "frmZirac_Isplate", "Isplaćeno")
+                baza.Izvrsi(RijecSql, jezik.IDJezik, "Global_ZiroRacun", "Račun")
+                baza.Izvrsi(RijecSql, jezik.IDJezik, "Global_lnkPeriodOd", "Od")
+                baza.Izvrsi(RijecSql, jezik.IDJezik, "Global_lnkPeriodDo", "Do")
+                Dim imena As New List(Of String)
+                AddHandler jezik.PropertyChanged, Sub(posiljatelj, e) imena.Add(e.PropertyName)
                 jezik.UcitajJezik(jezik.IDJezik)
+                jezik.Global_ZiroRacun_Dvotocka = "x"
+                jezik.Global_ProdajnaVrijednost_Dvotocka = "x"
 
                 Assert.Equal("Tip :", jezik.frmZirac_Vrsta_Dvotocka)
                 Assert.Equal("ISPLAĆENO", jezik.frmZirac_Isplate_Veliko)
+                Assert.Equal("Račun", jezik.Global_ZiroRacun)
+                Assert.Equal("Račun :", jezik.Global_ZiroRacun_Dvotocka)
+                Assert.Subset(New HashSet(Of String)(imena), New HashSet(Of String) From {
+                    "Global_ZiroRacun_Dvotocka", "Global_lnkPeriodOd_Dvotocka", "Global_lnkPeriodDo_Dvotocka", "Global_ProdajnaVrijednost_Dvotocka"})
                 Assert.Equal("RAČUN br. ", jezik.GetProperty("BrojRacuna"))
                 Assert.Equal("Tip", jezik.GetProperty("frmZirac_Vrsta"))
             End Using
