@@ -13,6 +13,7 @@ Partial Public Class TrenutniJezik
     Public Function UcitajOsnovni() As Byte
 
         Dim bInserted As Boolean
+        Dim bUpisan As Boolean
 
         Using sqlConnJezici As New SQLiteConnection(bOpcijeLokalno.ConnectionStringJezici)
 
@@ -60,6 +61,7 @@ Partial Public Class TrenutniJezik
                     ' failure partway keeps the rows already written.
                     sqlComm_.CommandText = "INSERT INTO Jezici (Naziv, Osnovni, GId, Veznik) VALUES ('Hrvatski',1, 17,'i')"
                     sqlComm_.ExecuteNonQuery()
+                    bUpisan = True
 
                     ' last_insert_rowid is tracked per connection, so this must run on the same
                     ' connection straight after the INSERT.
@@ -351,16 +353,18 @@ Partial Public Class TrenutniJezik
                         bInserted = True
                     Else
                         ' Thrown when the new ID could not be read. It lands in the Catch below,
-                        ' which tries the reduced insert.
+                        ' which shows it without a second insert.
                         Throw New Exception("Unos osnovnog jezika nije uspio !!!")
                     End If
                 End If
             Catch ex As Exception
 
-                ' This Catch runs after any failure in the Try, not only a failed insert. The
-                ' fallback inserts the language without GId and Veznik. Its label set is shorter:
-                ' VALUTA_TEXT, TECAJ_TEXT and PDV_ID are not written.
+                ' The fallback runs only when no default language was found and the insert above
+                ' wrote no row; any other failure is shown below. The fallback inserts the
+                ' language without GId and Veznik. Its label set is shorter: VALUTA_TEXT,
+                ' TECAJ_TEXT and PDV_ID are not written.
                 Try
+                    If bInserted OrElse bUpisan Then Throw ex
                     Dim sqlComm_ As New SQLiteCommand("INSERT INTO Jezici (Naziv, Osnovni) VALUES ('Hrvatski',1)", sqlConnJezici)
                     sqlComm_.ExecuteNonQuery()
 
@@ -638,7 +642,7 @@ Partial Public Class TrenutniJezik
                            "Opis greške : " & ex.Message,
                            MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly,
                            "Greška")
-                    ' Keeps the load below from running after both inserts failed.
+                    ' Keeps the load below from running after the failure.
                     bInserted = False
                 End Try
             Finally

@@ -984,8 +984,9 @@ Partial Public Class TrenutniJezik
             End Try
         End Using
         ' Falls back only when Rijeci held no row for this language, or when an error came before
-        ' the first row. The connection is already closed at this point.
-        If _hasData = False Then
+        ' the first row, and this is not the default language, which the fallback would load again.
+        ' The connection is already closed at this point.
+        If _hasData = False AndAlso JezikId <> DajIDJezikOsnovni() Then
             UcitajOsnovni()
 
         End If

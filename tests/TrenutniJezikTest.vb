@@ -50,6 +50,11 @@ Public Class TrenutniJezikTest
                 Assert.Equal("tisuća", jezik.Tisuca)
                 Assert.Equal("milijun", jezik.Milion)
                 Assert.Equal(jezik.PropertyDajDefaultValue("Milion"), jezik.Milion)
+
+                ' The default language with no texts is loaded as it is, not fallen back to again.
+                baza.Izvrsi("DELETE FROM Rijeci WHERE IDJezik = @p0", osnovni)
+                jezik.UcitajJezik(osnovni)
+                Assert.Equal(osnovni, jezik.IDJezik)
             End Using
         End Using
     End Sub
