@@ -11,7 +11,7 @@ Partial Public Class TrenutniJezik
     ''' funkcija za backup lokalne baze u cache 
     ''' </summary>
     Public Function BackupDatabase() As String
-        ' Stays empty unless the source database opens, so callers get an empty string on failure.
+        ' Stays empty unless the copy is made, so callers get an empty string on failure.
         Dim sPath As String = String.Empty
         Dim sCache As String = Environment.GetFolderPath(Environment.SpecialFolder.InternetCache)
         If System.IO.Directory.Exists(sCache & "\INFARKTURIRANJE") = False Then
@@ -41,6 +41,8 @@ Partial Public Class TrenutniJezik
                         resQ.Open()
                         resQ.Close()
                     Catch ex As Exception
+                        ' A failed copy goes on to the outer Catch, so no path is returned.
+                        Throw
                     Finally
                         resQ.Dispose()
                     End Try

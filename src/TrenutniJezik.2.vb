@@ -56,7 +56,6 @@ Partial Public Class TrenutniJezik
             ' The column name comes only from the fixed literals below. Broj and the language id
             ' go in as parameters, so no caller value is ever spliced into the SQL text.
             Dim sSQL As String = "SELECT IFNULL("
-            Dim SQLkomanda As SQLiteCommand
 
             ' Only 0 to 3 complete the SQL text. Any other sta leaves the statement unfinished, so
             ' the command fails, the Catch absorbs it, and the result is an empty string.
@@ -71,14 +70,15 @@ Partial Public Class TrenutniJezik
                     sSQL &= "Milijarda,'') FROM IznosiBroj WHERE Broj = @Broj AND IDJezik = @IDJezik"
             End Select
 
-            SQLkomanda = New SQLiteCommand(sSQL, dbBrojevi)
-            SQLkomanda.Parameters.AddWithValue("@Broj", Broj)
-            ' The language is read from _IDJezik at call time, so a lookup always follows the
-            ' language current at that moment.
-            SQLkomanda.Parameters.AddWithValue("@IDJezik", _IDJezik)
-            ' ExecuteScalar gives Nothing when no row matches Broj and IDJezik. IFNULL turns a
-            ' NULL column into '', so a row with no word also yields an empty string.
-            If SQLkomanda.ExecuteScalar IsNot Nothing Then sVrati = SQLkomanda.ExecuteScalar.ToString
+            Using SQLkomanda As New SQLiteCommand(sSQL, dbBrojevi)
+                SQLkomanda.Parameters.AddWithValue("@Broj", Broj)
+                ' The language is read from _IDJezik at call time, so a lookup always follows the
+                ' language current at that moment.
+                SQLkomanda.Parameters.AddWithValue("@IDJezik", _IDJezik)
+                ' ExecuteScalar gives Nothing when no row matches Broj and IDJezik. IFNULL turns a
+                ' NULL column into '', so a row with no word also yields an empty string.
+                If SQLkomanda.ExecuteScalar IsNot Nothing Then sVrati = SQLkomanda.ExecuteScalar.ToString
+            End Using
         Catch ex As Exception
         End Try
         ' The result is String.Empty for no row, a NULL column, an unknown sta, or any exception
@@ -538,7 +538,7 @@ Partial Public Class TrenutniJezik
     ''' The Description attribute is the text the property grid shows for this entry. The
     ''' DefaultValue attribute only decides when the value counts as unchanged.
     ''' </summary>
-    <System.ComponentModel.Category("Rijec"), System.ComponentModel.DefaultValue("Porez")>
+    <System.ComponentModel.Category("Rijec"), System.ComponentModel.DefaultValue("Ukupno")>
     <System.ComponentModel.Description("Tekst kolone ""Porez + Iznos"" na ispisu ponude, otpremnice i izlaznog računa")>
     Public Property PorezPlusIznosKolona() As String
         Get

@@ -180,6 +180,15 @@ Public Class TrenutniJezikTest
                     SQLiteConnection.ClearAllPools()
                     File.Delete(putanja)
                 End Try
+
+                ' A copy that cannot be written gives no path.
+                Directory.CreateDirectory(putanja)
+                Try
+                    Assert.Equal("", jezik.BackupDatabase())
+                Finally
+                    SQLiteConnection.ClearAllPools()
+                    Directory.Delete(putanja)
+                End Try
             End Using
         End Using
     End Sub
