@@ -327,9 +327,9 @@ Public Class Predlosci
                             Case 3
                                 sqlNaredba &= " PredlozakFaktura "
                         End Select
-                        ' The fallback takes the first row the query returns for the current
-                        ' company. It does not filter on Osnovni.
-                        sqlNaredba &= " WHERE IDFirma = " & IDFirma.ToString & " LIMIT 1"
+                        ' The fallback takes the current company's default template (Osnovni = 1),
+                        ' or its first template when none is marked.
+                        sqlNaredba &= " WHERE IDFirma = " & IDFirma.ToString & " ORDER BY Osnovni DESC LIMIT 1"
 
                         tmpNaredba.CommandText = sqlNaredba
                         tmpValue = tmpNaredba.ExecuteScalar()

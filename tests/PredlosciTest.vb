@@ -78,6 +78,8 @@ Public Class PredlosciTest
                 Assert.Equal("F1", predlosci.DajOpcijeString(racun, 3))
                 Assert.Equal("", predlosci.DajOpcijeString(99, 3))
                 Assert.Equal("F1", predlosci.DajOpcijeString(99, 3, True))
+                baza.Izvrsi("INSERT INTO PredlozakFaktura (Naziv, Osnovni, Opcije, IDFirma) VALUES (@p0, 1, @p1, 1)", "Osnovni", "F0")
+                Assert.Equal("F0", predlosci.DajOpcijeString(99, 3, True))
                 predlosci.IDFirma = 2
                 Assert.Equal("F2", predlosci.DajOpcijeString(99, 3, True))
                 Assert.Equal("", predlosci.DajOpcijeString(99, 1, True))
