@@ -126,6 +126,8 @@ Public Class BazaJeziciTest
                 Assert.Equal(engleski, jezici.DajIDOsnovni())
                 Assert.Equal(21, jezici.NadjiOsnovniGoogleID())
                 Assert.Equal("INVOICE no. ", jezici.GetProperty("BrojRacuna", 0))
+                jezici.Veznik = "plus"
+                Assert.Equal("plus", baza.Izvrsi("SELECT Veznik FROM Jezici WHERE ID = @p0", engleski))
 
                 jezici.IDJezik = hrvatski
                 Assert.False(jezici.JeDefault)
