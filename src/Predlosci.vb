@@ -367,7 +367,7 @@ Public Class Predlosci
                 VezaBaza.Open()
 
                 'Ucitaj sve predloške
-                Dim SqlIme As String = "SELECT ID, Naziv, Osnovni, 0 FROM PredlozakNarudzbenica " &
+                Dim SqlUpit As String = "SELECT ID, Naziv, Osnovni, 0 FROM PredlozakNarudzbenica " &
                                         "WHERE IDFirma = " & _IDFirma.ToString & " UNION ALL " &
                                         "SELECT ID, Naziv, Osnovni, 1 FROM PredlozakPonuda " &
                                         "WHERE IDFirma = " & _IDFirma.ToString & " UNION ALL " &
@@ -375,12 +375,12 @@ Public Class Predlosci
                                         "WHERE IDFirma = " & _IDFirma.ToString & " UNION ALL " &
                                         "SELECT ID, Naziv, Osnovni, 3 FROM PredlozakFaktura " &
                                         "WHERE IDFirma = " & _IDFirma.ToString
-                Dim ZapisiPtz As SQLiteDataReader = New SQLiteCommand(SqlIme, VezaBaza).ExecuteReader
-                While ZapisiPtz.Read
-                    _TablicaPredlosci.Rows.Add(ZapisiPtz(0), ZapisiPtz(1), ZapisiPtz(2), ZapisiPtz(3))
+                Dim Zapisi As SQLiteDataReader = New SQLiteCommand(SqlUpit, VezaBaza).ExecuteReader
+                While Zapisi.Read
+                    _TablicaPredlosci.Rows.Add(Zapisi(0), Zapisi(1), Zapisi(2), Zapisi(3))
                 End While
-                ZapisiPtz.Close()
-                ZapisiPtz = Nothing
+                Zapisi.Close()
+                Zapisi = Nothing
 
             Catch ex As Exception
                 MsgBox(ex.Message)

@@ -23,36 +23,36 @@ Partial Public Class TrenutniJezik
             End If
         End If
 
-        Dim osPath2 = sCache & "\INFARKTURIRANJE\Jezici.sqlite"
+        Dim sKopija = sCache & "\INFARKTURIRANJE\Jezici.sqlite"
 
-        Using sviQ As New SQLiteConnection(bOpcijeLokalno.ConnectionStringJezici)
+        Using sqlConnJezici As New SQLiteConnection(bOpcijeLokalno.ConnectionStringJezici)
             Try
-                sviQ.Open()
+                sqlConnJezici.Open()
 
                 ' FailIfMissing=False lets SQLite create the target file.
-                Using resQ As New SQLiteConnection(("Data Source=" & osPath2 & ";Version=3;New=False;Compress=True;FailIfMissing=False;").Replace("\", "/"))
+                Using sqlConnKopija As New SQLiteConnection(("Data Source=" & sKopija & ";Version=3;New=False;Compress=True;FailIfMissing=False;").Replace("\", "/"))
                     Try
-                        resQ.Open()
+                        sqlConnKopija.Open()
                         ' A page count of -1 copies every page in one step, from the source main
                         ' database into the target main database.
-                        sviQ.BackupDatabase(resQ, "main", "main", -1, Nothing, 0)
-                        resQ.Close()
+                        sqlConnJezici.BackupDatabase(sqlConnKopija, "main", "main", -1, Nothing, 0)
+                        sqlConnKopija.Close()
 
-                        resQ.Open()
-                        resQ.Close()
+                        sqlConnKopija.Open()
+                        sqlConnKopija.Close()
                     Catch ex As Exception
                         ' A failed copy goes on to the outer Catch, so no path is returned.
                         Throw
                     Finally
-                        resQ.Dispose()
+                        sqlConnKopija.Dispose()
                     End Try
                 End Using
 
-                sviQ.Close()
-                sPath = osPath2
+                sqlConnJezici.Close()
+                sPath = sKopija
             Catch ex As Exception
             Finally
-                sviQ.Dispose()
+                sqlConnJezici.Dispose()
             End Try
         End Using
         Return sPath

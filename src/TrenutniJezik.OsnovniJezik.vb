@@ -12,7 +12,7 @@ Partial Public Class TrenutniJezik
     ''' </summary>
     Public Function UcitajOsnovni() As Byte
 
-        Dim bInserted As Boolean
+        Dim bImaOsnovni As Boolean
         Dim bUpisan As Boolean
 
         Using sqlConnJezici As New SQLiteConnection(bOpcijeLokalno.ConnectionStringJezici)
@@ -25,7 +25,7 @@ Partial Public Class TrenutniJezik
                 sqlConnJezici.Open()
 
                 ' MAX over no matching rows still returns one row holding NULL. An empty table
-                ' therefore gives DBNull here rather than Nothing. bInserted then keeps its
+                ' therefore gives DBNull here rather than Nothing. bImaOsnovni then keeps its
                 ' default False, and the default language is created below.
                 Dim sqlComm_ As New SQLiteCommand("SELECT MAX(ID) FROM Jezici WHERE Osnovni = 1", sqlConnJezici)
                 Dim id_ As Object = sqlComm_.ExecuteScalar()
@@ -33,13 +33,13 @@ Partial Public Class TrenutniJezik
                 If id_ IsNot Nothing Then
                     If Not id_.Equals(DBNull.Value) Then
                         _IDJezik = CInt(id_)
-                        bInserted = True
+                        bImaOsnovni = True
                     End If
                 Else
-                    bInserted = False
+                    bImaOsnovni = False
                 End If
 
-                If bInserted Then
+                If bImaOsnovni Then
                     ' The connector is looked up in the in-memory table, not in the database, so
                     ' the table must already hold this language's row. With no match or more than
                     ' one match, "i" is used.
@@ -350,7 +350,7 @@ Partial Public Class TrenutniJezik
                         ' The new language is held as if it had been found above.
                         _TablicaJezici.Rows.Add(CInt(id_), "Hrvatski", 1, 17, "i")
                         _IDJezik = CInt(id_)
-                        bInserted = True
+                        bImaOsnovni = True
                     Else
                         ' Thrown when the new ID could not be read. It lands in the Catch below,
                         ' which shows it without a second insert.
@@ -364,19 +364,19 @@ Partial Public Class TrenutniJezik
                 ' language without GId and Veznik. Its label set is shorter: VALUTA_TEXT,
                 ' TECAJ_TEXT and PDV_ID are not written.
                 Try
-                    If bInserted OrElse bUpisan Then Throw ex
+                    If bImaOsnovni OrElse bUpisan Then Throw ex
                     Dim sqlComm_ As New SQLiteCommand("INSERT INTO Jezici (Naziv, Osnovni) VALUES ('Hrvatski',1)", sqlConnJezici)
                     sqlComm_.ExecuteNonQuery()
 
                     ' Same rule as above: this must follow the INSERT on the same connection for
                     ' the ID to belong to the new row.
                     sqlComm_.CommandText = "SELECT last_insert_rowid()"
-                    Dim bId As Object = sqlComm_.ExecuteScalar()
+                    Dim id_ As Object = sqlComm_.ExecuteScalar()
 
-                    If bId IsNot Nothing AndAlso Not bId.Equals(DBNull.Value) Then
+                    If id_ IsNot Nothing AndAlso Not id_.Equals(DBNull.Value) Then
                         ' Same pattern as the full insert: parameters are added once, values
                         ' change per label, and Vrsta stays 0.
-                        sqlComm_.CommandText = "INSERT INTO Rijeci (IDJezik, Sta, Vrijednost, Vrsta) VALUES (" & bId.ToString & ", @Sta, @Vrijednost, @Vrsta)"
+                        sqlComm_.CommandText = "INSERT INTO Rijeci (IDJezik, Sta, Vrijednost, Vrsta) VALUES (" & id_.ToString & ", @Sta, @Vrijednost, @Vrsta)"
                         With sqlComm_.Parameters
                             .Add("@Sta", Data.DbType.String)
                             .Add("@Vrijednost", Data.DbType.String)
@@ -627,11 +627,11 @@ Partial Public Class TrenutniJezik
                             .Item("@Vrsta").value = 0
                         End With
                         sqlComm_.ExecuteNonQuery()
-                        _TablicaJezici.Rows.Add(CInt(bId), "Hrvatski", 1)
-                        _IDJezik = CInt(bId)
-                        bInserted = True
+                        _TablicaJezici.Rows.Add(CInt(id_), "Hrvatski", 1)
+                        _IDJezik = CInt(id_)
+                        bImaOsnovni = True
                     Else
-                        ' Lands in the inner Catch, which shows the message and leaves bInserted
+                        ' Lands in the inner Catch, which shows the message and leaves bImaOsnovni
                         ' False.
                         Throw New Exception("Unos osnovnog jezika nije uspio !!!")
                     End If
@@ -643,7 +643,7 @@ Partial Public Class TrenutniJezik
                            MsgBoxStyle.Critical Or MsgBoxStyle.OkOnly,
                            "Greška")
                     ' Keeps the load below from running after the failure.
-                    bInserted = False
+                    bImaOsnovni = False
                 End Try
             Finally
                 sqlConnJezici.Close()
@@ -655,9 +655,9 @@ Partial Public Class TrenutniJezik
 
         End Using
 
-        ' bInserted is True when the MAX(ID) query found a default language or one was created. The
+        ' bImaOsnovni is True when the MAX(ID) query found a default language or one was created. The
         ' load runs after the Using, once the connection is closed and _popunjavam is False.
-        If bInserted Then
+        If bImaOsnovni Then
             UcitajJezik(_IDJezik)
         End If
 
