@@ -443,9 +443,9 @@ Public Class BazaJezici
                         ' Only writable TrenutniJezik properties with Category "Rijec" and a
                         ' DescriptionAttribute get a row, with Vrsta 0 and the property's default
                         ' value.
-                        For Each prop As System.Reflection.PropertyInfo In bTrenutniJezik.[GetType]().GetProperties()
+                        For Each prop As System.Reflection.PropertyInfo In bTrenutniJezik.GetType().GetProperties()
                             If prop IsNot Nothing AndAlso prop.CanWrite AndAlso TypeDescriptor.GetProperties(bTrenutniJezik)(prop.Name).Attributes.Count > 0 Then
-                                Dim attributeCategory As System.ComponentModel.CategoryAttribute = DirectCast(TypeDescriptor.GetProperties(bTrenutniJezik)(prop.Name).Attributes(GetType(CategoryAttribute)), CategoryAttribute)
+                                Dim attributeCategory As CategoryAttribute = DirectCast(TypeDescriptor.GetProperties(bTrenutniJezik)(prop.Name).Attributes(GetType(CategoryAttribute)), CategoryAttribute)
                                 If attributeCategory IsNot Nothing AndAlso attributeCategory.Category = "Rijec" AndAlso TypeDescriptor.GetProperties(bTrenutniJezik)(prop.Name).Attributes(GetType(DescriptionAttribute)) IsNot Nothing Then
                                     Try
                                         With Cmd.Parameters

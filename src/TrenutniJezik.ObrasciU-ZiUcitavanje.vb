@@ -778,8 +778,7 @@ Partial Public Class TrenutniJezik
 
         Try
             _popunjavam = True
-            Dim _MyPropertys() As PropertyInfo = Me.GetType.GetProperties()
-            For Each p As PropertyInfo In _MyPropertys
+            For Each p As PropertyInfo In Me.GetType.GetProperties()
 
                 ' Attributes.Count > 0 is only a coarse filter. For a property with attributes but
                 ' no DefaultValueAttribute, the cast yields Nothing and .Value throws, so the
@@ -788,7 +787,7 @@ Partial Public Class TrenutniJezik
                 If p IsNot Nothing AndAlso p.CanWrite AndAlso TypeDescriptor.GetProperties(Me)(p.Name).Attributes.Count > 0 Then
                     'DefaultValueAttribute
                     Try
-                        p.SetValue(Me, CType(TypeDescriptor.GetProperties(Me)(p.Name).Attributes(GetType(Global.System.ComponentModel.DefaultValueAttribute)), Global.System.ComponentModel.DefaultValueAttribute).Value.ToString, Nothing)
+                        p.SetValue(Me, CType(TypeDescriptor.GetProperties(Me)(p.Name).Attributes(GetType(DefaultValueAttribute)), DefaultValueAttribute).Value.ToString, Nothing)
                     Catch ex As Exception
                     End Try
                 End If
@@ -808,7 +807,7 @@ Partial Public Class TrenutniJezik
         Dim _s As String = String.Empty
 
         Try
-            _s = CType(TypeDescriptor.GetProperties(Me)(_PropertyName).Attributes(GetType(Global.System.ComponentModel.DefaultValueAttribute)), Global.System.ComponentModel.DefaultValueAttribute).Value.ToString
+            _s = CType(TypeDescriptor.GetProperties(Me)(_PropertyName).Attributes(GetType(DefaultValueAttribute)), DefaultValueAttribute).Value.ToString
         Catch ex As Exception
         End Try
 
