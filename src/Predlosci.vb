@@ -12,7 +12,7 @@ Public Class Predlosci
     Implements INotifyPropertyChanged, IDisposable
 
 
-#Region "Priuvatne varijable"
+#Region "Privatne varijable"
 
     Private bOpcijeLokalno As OpcijeLokalno
     Private bOpcijeTvrtka As OpcijeTvrtka

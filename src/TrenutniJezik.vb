@@ -25,10 +25,6 @@ Partial Public Class TrenutniJezik
    'definiramo sve parametre i prevode koda koji se odnosi na obradu podataka u programu, a ne odnosi se na ispis
    'definiramo parametre i prevode koda koji se odnosi na obrasce
    Dim _frmTraziDetaljnoPartneri_Text As String
-   ''' <summary>
-   ''' These names contain a double underscore, which is an ordinary part of the identifier. Any
-   ''' member that reads them must use the same spelling.
-   ''' </summary>
    Dim _frmTraziDetaljnoRacuni_Text As String
    ''' <summary>
    ''' This flag starts as False, like any Boolean field.
