@@ -655,8 +655,8 @@ Partial Public Class TrenutniJezik
 
         End Using
 
-        ' bImaOsnovni is True when the MAX(ID) query found a default language or one was created. The
-        ' load runs after the Using, once the connection is closed and _popunjavam is False.
+        ' bImaOsnovni is True when the MAX(ID) query found a default language or one was created.
+        ' The load runs after the Using, once the connection is closed and _popunjavam is False.
         If bImaOsnovni Then
             UcitajJezik(_IDJezik)
         End If
